@@ -1,0 +1,116 @@
+Imports System.IO
+Imports System.Text
+
+Public Class Form2b
+
+
+    Private Sub LưuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LưuToolStripMenuItem.Click
+        Dim dlg As New SaveFileDialog
+        dlg.Filter = "Tệp văn bản (*.rtf) | *.rtf"
+        dlg.ShowDialog()
+        ' A freshly created dialog keeps FileName empty when the user cancels, so this check is
+        ' what skips the write on cancel.
+        If (dlg.FileName <> "") Then
+            Try
+                Dim a = dlg.FileName
+                ' Writes the plain Text as UTF-16 with a byte order mark, overwriting any existing
+                ' file; no RTF markup is saved despite the extension.
+                Dim sw As New StreamWriter(a, False, Encoding.Unicode)
+                sw.WriteLine(RichTextBox1.Text)
+                sw.Close()
+            Catch ex As Exception
+                MsgBox("Hãy nhập tên văn bản ")
+            Finally
+                FileClose(1)
+            End Try
+        End If
+    End Sub
+
+    Private Sub MớiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MớiToolStripMenuItem.Click
+        RichTextBox1.Clear()
+
+    End Sub
+
+    Private Sub MởToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MởToolStripMenuItem.Click
+        Dim dlg As New OpenFileDialog
+        Dim sw As StreamReader = Nothing
+        dlg.Filter = "Tệp văn bản (*rtf) | *.rtf"
+        dlg.ShowDialog()
+        If (dlg.FileName <> "") Then
+            Try
+                ' StreamReader detects the byte order mark, so files written by Save as UTF-16
+                ' read back correctly.
+                sw = New StreamReader(dlg.FileName)
+                RichTextBox1.Text = sw.ReadToEnd()
+            Catch ex As Exception
+                MsgBox("Lỗi mở file")
+            Finally
+                If sw IsNot Nothing Then
+                    sw.Close()
+                End If
+            End Try
+        End If
+    End Sub
+
+    Private Sub LưuNhưToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LưuNhưToolStripMenuItem.Click
+        Dim dlg As New SaveFileDialog
+        dlg.Filter = "Text File (*.rtf) | *.rtf"
+        dlg.ShowDialog()
+        If (dlg.FileName <> "") Then
+            Try
+                ' OpenMode.Output creates or truncates the file; file number 1 must not already be
+                ' open.
+                FileOpen(1, dlg.FileName, OpenMode.Output)
+                PrintLine(1, RichTextBox1.Text)
+            Catch ex As Exception
+                MsgBox("Hãy nhập tên văn bản mới")
+            Finally
+                ' Runs even when opening or writing fails, so file number 1 is released for the
+                ' next save.
+                FileClose(1)
+            End Try
+        End If
+    End Sub
+
+    Private Sub ThoátToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles THoátToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub HoànTácCtrlZToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HoànTácCtrlZToolStripMenuItem.Click
+        RichTextBox1.Undo()
+
+    End Sub
+
+    Private Sub LàmLạiCtrlYToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LàmLạiCtrlYToolStripMenuItem.Click
+        RichTextBox1.Redo()
+
+    End Sub
+
+    Private Sub SaoCtrlCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaoCtrlCToolStripMenuItem.Click
+        RichTextBox1.Copy()
+    End Sub
+
+    Private Sub DánCtrlVToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DánCtrlVToolStripMenuItem.Click
+        RichTextBox1.Paste()
+    End Sub
+
+    Private Sub PhôngToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhôngToolStripMenuItem.Click
+        Try
+            Dim dlg As New FontDialog
+            If (dlg.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+                ' Applies one font to the whole text box, not just the selection.
+                RichTextBox1.Font = dlg.Font
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub CắtCtrlCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CắtCtrlCToolStripMenuItem.Click
+        RichTextBox1.Cut()
+    End Sub
+
+    Private Sub ChọnHếtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChọnHếtToolStripMenuItem.Click
+        RichTextBox1.SelectAll()
+
+    End Sub
+End Class

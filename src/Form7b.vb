@@ -1,0 +1,119 @@
+Imports System.IO
+''' <summary>
+''' Results editor; files are read and written through the plain Text property, so no formatting is
+''' ever stored.
+''' </summary>
+Public Class Form7b
+
+    Private Sub LưuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LưuToolStripMenuItem.Click
+        Dim Save As New SaveFileDialog
+
+        Save.Filter = "Tệp văn bản (*.rtf) | *.rtf"
+        Save.ShowDialog()
+        ' Cancelling the dialog leaves FileName empty, so nothing is written.
+        If Save.FileName <> "" Then
+            Try
+                Dim FileName As String = Save.FileName
+                ' False overwrites an existing file, and Unicode writes UTF-16 with a byte-order
+                ' mark.
+                Dim SW As New StreamWriter(FileName, False, System.Text.Encoding.Unicode)
+                SW.WriteLine(RichTextBox1.Text)
+                SW.Close()
+            Catch Ex As Exception
+                MsgBox("Hãy nhập tên văn bản ")
+
+            Finally
+                FileClose(1)
+            End Try
+        End If
+    End Sub
+
+    Private Sub MớiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MớiToolStripMenuItem.Click
+        RichTextBox1.Clear()
+    End Sub
+
+    Private Sub MởToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MởToolStripMenuItem.Click
+        Dim SR As StreamReader
+        Dim open As New OpenFileDialog
+
+        open.Filter = "Tệp văn bản (*rtf) | *.rtf"
+        open.ShowDialog()
+        If open.FileName <> "" Then
+            Try
+                ' The reader detects the byte-order mark, so files written by LưuToolStripMenuItem
+                ' load back as UTF-16.
+                SR = New StreamReader(open.FileName)
+                RichTextBox1.Text = SR.ReadToEnd
+            Catch ex As Exception
+                MsgBox("Lỗi mở file")
+            Finally
+                ' SR stays Nothing when the constructor throws, for example on a missing file.
+                If SR IsNot Nothing Then
+                    SR.Close()
+                End If
+            End Try
+        End If
+    End Sub
+
+    Private Sub LưuNhưToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LưuNhưToolStripMenuItem.Click
+        Dim sv As New SaveFileDialog
+
+        sv.Filter = "Text File (*.rtf) | *.rtf"
+        sv.ShowDialog()
+        If sv.FileName <> "" Then
+            Try
+                'Ky tu mo dau: dung File open phai cung cap duong dan day du cua tep tin.
+                FileOpen(1, sv.FileName, OpenMode.Output)
+                ' Output mode replaces any existing content of the file.
+                PrintLine(1, RichTextBox1.Text)
+            Catch ex As Exception
+                MsgBox("Hãy nhập tên văn bản mới")
+            Finally
+                ' Releases file number 1 even after a failed write, so the next save can open it
+                ' again.
+                FileClose(1)
+            End Try
+        End If
+    End Sub
+
+    Private Sub ThoátToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles THoátToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub HoànTácCtrlZToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HoànTácCtrlZToolStripMenuItem.Click
+        RichTextBox1.Undo()
+    End Sub
+
+    Private Sub LàmLạiCtrlYToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LàmLạiCtrlYToolStripMenuItem.Click
+        RichTextBox1.Redo()
+    End Sub
+
+    Private Sub SaoCtrlCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaoCtrlCToolStripMenuItem.Click
+        RichTextBox1.Copy()
+    End Sub
+
+    Private Sub DánCtrlVToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DánCtrlVToolStripMenuItem.Click
+        RichTextBox1.Paste()
+    End Sub
+
+    Private Sub PhôngToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhôngToolStripMenuItem.Click
+        Try
+            Dim fd As New FontDialog
+
+            ' The font is applied to the whole box, and only when the user confirms.
+            If fd.ShowDialog = Windows.Forms.DialogResult.OK Then
+                RichTextBox1.Font = fd.Font
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub CắtCtrlCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CắtCtrlCToolStripMenuItem.Click
+        RichTextBox1.Cut()
+    End Sub
+
+    Private Sub ChọnHếtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChọnHếtToolStripMenuItem.Click
+        RichTextBox1.SelectAll()
+    End Sub
+End Class

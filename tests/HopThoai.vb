@@ -25,8 +25,24 @@ Friend Module HopThoai
 
     ''' <summary>Types a full path into a file dialog and presses Save or Open.</summary>
     Public Sub ChonTep(ByVal hop As Form, ByVal duongDan As String)
-        hop.Controls.OfType(Of ComboBox)().First().Text = duongDan
+        hop.Controls.OfType(Of ComboBox)().First(Function(o) o.DropDownStyle = ComboBoxStyle.DropDown).Text = duongDan
         hop.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the entry of that name in the window's menu, at any depth.</summary>
+    Public Sub Bam(ByVal f As Form, ByVal mucMenu As String)
+        Dim muc As IEnumerable(Of ToolStripItem) = CType(f.Controls("MenuStrip1"), MenuStrip).Items.Cast(Of ToolStripItem)()
+        Do Until muc.Any(Function(m) m.Name = mucMenu)
+            muc = muc.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).ToArray()
+        Loop
+        muc.Single(Function(m) m.Name = mucMenu).PerformClick()
+    End Sub
+
+    ''' <summary>Shows the main window and clicks one of its menu entries, as a user does.</summary>
+    Public Sub MoTuMenu(ByVal mucMenu As String)
+        Dim chinh As Form = Global.Your_Processing.My.MyProject.Forms.Form1
+        chinh.Show()
+        Bam(chinh, mucMenu)
     End Sub
 
     ''' <summary>Closes every window that a test left open.</summary>

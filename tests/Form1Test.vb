@@ -1,0 +1,32 @@
+Imports Your_Processing.My
+
+Public Class Form1Test
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DongHet()
+    End Sub
+
+    <Theory>
+    <InlineData("XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1", "Form1a", False)>
+    <InlineData("XácĐịnhHệSốMToolStripMenuItem", "Form2a", False)>
+    <InlineData("PhươngÁn1ToolStripMenuItem", "Form3a", False)>
+    <InlineData("PhươngÁn2ToolStripMenuItem", "Form4a", False)>
+    <InlineData("ĐoSuấtĐiệnĐộngVàĐiệnTrởTrongCủaNguồnĐiệnToolStripMenuItem", "Form5a", False)>
+    <InlineData("XácĐịnhThànhPhầnNằmNgangCủaTừTrườngTráiĐấtToolStripMenuItem", "Form6a", False)>
+    <InlineData("XácĐịnhChiếtSuấtCủaNướcVàTiêuCựCủaThấuKínhPhânKìToolStripMenuItem", "Form7a", False)>
+    <InlineData("XácĐịnhChuKìDaoToolStripMenuItem", "Form8a", False)>
+    <InlineData("XácĐịnhTốcĐộTruyềnSóngÂmToolStripMenuItem", "Form9a", False)>
+    <InlineData("PhươngÁn1ToolStripMenuItem1", "Form10a", False)>
+    <InlineData("PhươngÁn2ToolStripMenuItem1", "Form11a", False)>
+    <InlineData("ĐạiLượngKhôngĐôToolStripMenuItem", "Formquyuoc1", True)>
+    <InlineData("QuyƯớcĐơnVịToolStripMenuItem1", "Formquyuoc2", True)>
+    <InlineData("ThôngTinTácGiảToolStripMenuItem", "Formthongtin", True)>
+    Public Sub MucMenuMoCuaSoCuaNo(ByVal mucMenu As String, ByVal cuaSo As String, ByVal coHinh As Boolean)
+        MoTuMenu(mucMenu)
+        Assert.NotNull(MyProject.Forms.Form1.BackgroundImage)
+        Dim mo As Form = Application.OpenForms(cuaSo)
+        Assert.True(mo.Visible)
+        Assert.Equal(coHinh, mo.BackgroundImage IsNot Nothing)
+    End Sub
+End Class

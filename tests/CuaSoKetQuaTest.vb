@@ -5,7 +5,7 @@ Imports Your_Processing
 ''' The thirteen results windows are copies of one editor: each command is one theory over them.
 ''' </summary>
 Public Class CuaSoKetQuaTest
-    Implements IDisposable
+    Inherits CuaSoTest
 
     Public Shared ReadOnly Property CuaSo As IEnumerable(Of Object())
         Get
@@ -17,8 +17,8 @@ Public Class CuaSoKetQuaTest
 
     Private ReadOnly tepTam As New List(Of String)
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DongHet()
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         For Each tep As String In tepTam
             File.Delete(tep)
         Next

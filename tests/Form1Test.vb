@@ -1,11 +1,7 @@
 Imports Your_Processing.My
 
 Public Class Form1Test
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DongHet()
-    End Sub
+    Inherits CuaSoTest
 
     <Theory>
     <InlineData("XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1", "Form1a", False)>

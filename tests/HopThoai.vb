@@ -52,3 +52,18 @@ Friend Module HopThoai
         Next
     End Sub
 End Module
+
+''' <summary>
+''' Every window test types numbers in the invariant culture and closes the windows it opened.
+''' </summary>
+Public MustInherit Class CuaSoTest
+    Implements IDisposable
+
+    Protected Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+    End Sub
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        DongHet()
+    End Sub
+End Class

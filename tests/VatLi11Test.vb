@@ -1,18 +1,8 @@
-Imports System.Globalization
-Imports System.Threading
 Imports Your_Processing.My
 
 ''' <summary>The calculation windows of Vật lí 11, each opened from Form1's menu.</summary>
 Public Class VatLi11Test
-    Implements IDisposable
-
-    Public Sub New()
-        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DongHet()
-    End Sub
+    Inherits CuaSoTest
 
     <Fact>
     Public Sub SuatDienDongVaDienTroTrong()

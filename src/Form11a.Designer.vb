@@ -58,7 +58,7 @@ Partial Class Form11a
         '
         'Column1
         '
-        Me.Column1.HeaderText = "Khoảng cách từ hai khe đến màn D (m)"
+        Me.Column1.HeaderText = "Khoảng cách đến màn D (m)"
         Me.Column1.Name = "Column1"
         Me.Column1.Width = 150
         '

@@ -82,7 +82,7 @@ Partial Class Form6a
         '
         'Column2
         '
-        Me.Column2.HeaderText = "Góc lệch của kim nam châm α (độ)"
+        Me.Column2.HeaderText = "Góc lệch của kim α (độ)"
         Me.Column2.Name = "Column2"
         Me.Column2.Width = 150
         '

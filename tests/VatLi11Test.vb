@@ -21,14 +21,15 @@ Public Class VatLi11Test
 
     ''' <summary>A line needs two trials at two different currents.</summary>
     <Theory>
-    <InlineData("0.1", "0.1")>
-    <InlineData("0.1", Nothing)>
-    Public Sub SuatDienDongCanHaiDongDienKhacNhau(ByVal I1 As String, ByVal I2 As String)
+    <InlineData("0.1")>
+    <InlineData("0.1 0.1 0.1")>
+    Public Sub SuatDienDongCanHaiDongDienKhacNhau(ByVal dong As String)
         MoTuMenu("ĐoSuấtĐiệnĐộngVàĐiệnTrởTrongCủaNguồnĐiệnToolStripMenuItem")
         Dim f = MyProject.Forms.Form5a
         f.TextBox1.Text = "2"
-        f.DataGridView1.Rows.Add(I1, "1.25")
-        If I2 IsNot Nothing Then f.DataGridView1.Rows.Add(I2, "1")
+        For Each I As String In dong.Split(" "c)
+            f.DataGridView1.Rows.Add(I, "1.25")
+        Next
         Dim hop As Form = KhiHopThoaiMo(Sub() f.Button1.PerformClick(), Sub(h) h.Close())
         Assert.Equal("MessageBoxForm", hop.GetType().Name)
         Assert.Equal("", MyProject.Forms.Form5b.RichTextBox1.Text)

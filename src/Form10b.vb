@@ -20,9 +20,9 @@ Public Class Form10b
                 Dim FileName As String = Luu.FileName
                 ' Writes only the plain Text as UTF-16 with a byte order mark, overwriting any
                 ' existing file; fonts and formatting are not saved.
-                Dim objWriter As New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Unicode)
-                objWriter.WriteLine(RichTextBox1.Text)
-                objWriter.Close()
+                Using objWriter As New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Unicode)
+                    objWriter.Write(RichTextBox1.Text)
+                End Using
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -69,13 +69,11 @@ Public Class Form10b
         End With
         If dieudactao.FileName <> "" Then
             Try
-                FileOpen(1, dieudactao.FileName, OpenMode.Output)
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(dieudactao.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally
-                ' Releases file number 1 even after a failed write, so the next FileOpen(1) can
-                ' use it.
                 FileClose(1)
             End Try
         End If

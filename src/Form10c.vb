@@ -10,11 +10,10 @@ Public Class Form10c
                 Dim strTen1 As String = save.FileName
                 ' False overwrites an existing file; Encoding.Unicode writes UTF-16 with a byte
                 ' order mark, which the reader in Mở detects.
-                Dim sw As New System.IO.StreamWriter(strTen1, False, System.Text.Encoding.Unicode)
-                ' Only the plain Text is written, so fonts and formatting are not kept; WriteLine
-                ' adds a trailing newline on every save.
-                sw.WriteLine(RichTextBox1.Text)
-                sw.Close()
+                Using sw As New System.IO.StreamWriter(strTen1, False, System.Text.Encoding.Unicode)
+                    ' Only the plain Text is written, so fonts and formatting are not kept.
+                    sw.Write(RichTextBox1.Text)
+                End Using
             Catch exc As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -57,8 +56,7 @@ Public Class Form10c
         If (save.FileName <> "") Then
             Try
                 'write data into myfile
-                FileOpen(1, save.FileName, OpenMode.Output)
-                PrintLine(1, RichTextBox1.Text)
+                System.IO.File.WriteAllText(save.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch exc As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally

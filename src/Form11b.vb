@@ -12,10 +12,10 @@ Public Class Form11b
                 ' False overwrites any existing file, and Unicode writes UTF-16 with a byte order
                 ' mark.
                 tw = New System.IO.StreamWriter(file, False, System.Text.Encoding.Unicode)
-                ' Text holds only the characters, so fonts and formatting are not saved, and
-                ' WriteLine adds a line break after them.
-                tw.WriteLine(RichTextBox1.Text)
-                tw.Close()
+                Using tw
+                    ' Text holds only the characters, so fonts and formatting are not saved.
+                    tw.Write(RichTextBox1.Text)
+                End Using
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -61,13 +61,11 @@ Public Class Form11b
         sfd.ShowDialog()
         If sfd.FileName <> "" Then
             Try
-                ' Output mode creates or overwrites the file under file number 1.
-                FileOpen(1, sfd.FileName, OpenMode.Output)
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(sfd.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally
-                ' Releasing number 1 even after a failure lets the next Save As open it again.
                 FileClose(1)
             End Try
         End If

@@ -14,9 +14,9 @@ Public Class Form1b
                 ' False overwrites any existing file. The Unicode encoding writes UTF-16 with a
                 ' byte order mark. Only the plain Text is saved, so formatting and font are not
                 ' kept.
-                Dim FileWriter As New System.IO.StreamWriter(name, False, System.Text.Encoding.Unicode)
-                FileWriter.WriteLine(RichTextBox1.Text)
-                FileWriter.Close()
+                Using FileWriter As New System.IO.StreamWriter(name, False, System.Text.Encoding.Unicode)
+                    FileWriter.Write(RichTextBox1.Text)
+                End Using
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -59,10 +59,8 @@ Public Class Form1b
         savefile.ShowDialog()
         If savefile.FileName <> "" Then
             Try
-                ' Output mode creates the file or replaces its contents.
-                FileOpen(1, savefile.FileName, OpenMode.Output)
-                ' PrintLine adds a line terminator after the text.
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(savefile.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch exp As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally

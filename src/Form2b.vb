@@ -15,9 +15,9 @@ Public Class Form2b
                 Dim a = dlg.FileName
                 ' Writes the plain Text as UTF-16 with a byte order mark, overwriting any existing
                 ' file; no RTF markup is saved despite the extension.
-                Dim sw As New StreamWriter(a, False, Encoding.Unicode)
-                sw.WriteLine(RichTextBox1.Text)
-                sw.Close()
+                Using sw As New StreamWriter(a, False, Encoding.Unicode)
+                    sw.Write(RichTextBox1.Text)
+                End Using
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -58,15 +58,11 @@ Public Class Form2b
         dlg.ShowDialog()
         If (dlg.FileName <> "") Then
             Try
-                ' OpenMode.Output creates or truncates the file; file number 1 must not already be
-                ' open.
-                FileOpen(1, dlg.FileName, OpenMode.Output)
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(dlg.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally
-                ' Runs even when opening or writing fails, so file number 1 is released for the
-                ' next save.
                 FileClose(1)
             End Try
         End If

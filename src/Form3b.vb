@@ -21,10 +21,10 @@ Public Class Form3b
                 ' False overwrites any existing file, and Unicode writes UTF-16 with a byte order
                 ' mark.
                 txtline = New StreamWriter(fil, False, System.Text.Encoding.Unicode)
-                ' Text holds only the characters, so fonts and formatting are not written, and
-                ' WriteLine adds one line break at the end.
-                txtline.WriteLine(RichTextBox1.Text)
-                txtline.Close()
+                Using txtline
+                    ' Text holds only the characters, so fonts and formatting are not written.
+                    txtline.Write(RichTextBox1.Text)
+                End Using
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -69,10 +69,8 @@ Public Class Form3b
 
         If sfilena.FileName <> "" Then
             Try
-                ' Output mode creates or truncates the file; file number 1 is fixed so the Finally
-                ' block can release it.
-                FileOpen(1, sfilena.FileName, OpenMode.Output)
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(sfilena.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally

@@ -9,9 +9,9 @@ Public Class Form4b
             Try
                 ' Writes the plain text, not RTF markup, as UTF-16 with a byte order mark. The
                 ' open handler's StreamReader detects that mark, so the text reads back unchanged.
-                Dim luuvanban As New System.IO.StreamWriter(x.FileName, False, System.Text.Encoding.Unicode)
-                luuvanban.WriteLine(RichTextBox1.Text)
-                luuvanban.Close()
+                Using luuvanban As New System.IO.StreamWriter(x.FileName, False, System.Text.Encoding.Unicode)
+                    luuvanban.Write(RichTextBox1.Text)
+                End Using
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -52,10 +52,8 @@ Public Class Form4b
         x.ShowDialog()
         If x.FileName <> "" Then
             Try
-                ' Uses VB file number 1. Finally closes it even when PrintLine fails, so the
-                ' number is free for the next save.
-                FileOpen(1, x.FileName, OpenMode.Output)
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(x.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally

@@ -15,11 +15,10 @@ Public Class Form5b
                 n = SaveFileDialog1.FileName
                 ' False overwrites any existing file rather than appending; Unicode writes UTF-16
                 ' with a byte order mark.
-                Dim outf As New StreamWriter(n, False, System.Text.Encoding.Unicode)
-                ' Text holds characters only, so fonts are not saved, and WriteLine adds one line
-                ' break at the end.
-                outf.WriteLine(RichTextBox1.Text)
-                outf.Close()
+                Using outf As New StreamWriter(n, False, System.Text.Encoding.Unicode)
+                    ' Text holds characters only, so fonts are not saved.
+                    outf.Write(RichTextBox1.Text)
+                End Using
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -43,7 +42,7 @@ Public Class Form5b
 
             Try
                 ' The reader picks the encoding from the byte order mark, so a file from Save
-                ' loads back as the same characters plus that line break.
+                ' loads back as the same characters.
                 inf = New StreamReader(OpenFileDialog1.FileName)
                 RichTextBox1.Text = inf.ReadToEnd
             Catch ex As Exception
@@ -63,10 +62,8 @@ Public Class Form5b
         SaveFileDialog1.ShowDialog()
         If SaveFileDialog1.FileName <> "" Then
             Try
-                ' Output mode creates or truncates the file; number 1 must match the FileClose in
-                ' Finally.
-                FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(SaveFileDialog1.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally

@@ -16,10 +16,9 @@ Public Class Form6b
         ' Cancelling the dialog leaves FileName empty, so nothing is written.
         If savefile.FileName <> "" Then
             Try
-                Dim mystream As IO.StreamWriter = New IO.StreamWriter(savefile.FileName, False, System.Text.Encoding.Unicode)
-                ' WriteLine adds a line break after the text.
-                mystream.WriteLine(RichTextBox1.Text)
-                mystream.Close()
+                Using mystream As IO.StreamWriter = New IO.StreamWriter(savefile.FileName, False, System.Text.Encoding.Unicode)
+                    mystream.Write(RichTextBox1.Text)
+                End Using
             Catch vio As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -59,14 +58,11 @@ Public Class Form6b
         save.ShowDialog()
         If save.FileName <> "" Then
             Try
-                ' File number 1 must be free here, since FileOpen throws if it is already open.
-                ' Output mode creates or truncates the file.
-                FileOpen(1, save.FileName, OpenMode.Output)
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(save.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally
-                ' Closing in Finally frees number 1 even when writing fails.
                 FileClose(1)
             End Try
         End If

@@ -16,9 +16,9 @@ Public Class Form7b
                 Dim FileName As String = Save.FileName
                 ' False overwrites an existing file, and Unicode writes UTF-16 with a byte-order
                 ' mark.
-                Dim SW As New StreamWriter(FileName, False, System.Text.Encoding.Unicode)
-                SW.WriteLine(RichTextBox1.Text)
-                SW.Close()
+                Using SW As New StreamWriter(FileName, False, System.Text.Encoding.Unicode)
+                    SW.Write(RichTextBox1.Text)
+                End Using
             Catch Ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
 
@@ -62,15 +62,11 @@ Public Class Form7b
         sv.ShowDialog()
         If sv.FileName <> "" Then
             Try
-                'Ky tu mo dau: dung File open phai cung cap duong dan day du cua tep tin.
-                FileOpen(1, sv.FileName, OpenMode.Output)
-                ' Output mode replaces any existing content of the file.
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(sv.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally
-                ' Releases file number 1 even after a failed write, so the next save can open it
-                ' again.
                 FileClose(1)
             End Try
         End If

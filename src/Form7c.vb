@@ -13,11 +13,10 @@ Public Class Form7c
         If savefile.FileName <> "" Then
             Try
                 Dim filename As String = savefile.FileName
-                ' False overwrites an existing file; Unicode writes UTF-16 with a byte order mark,
-                ' and WriteLine adds a trailing line break.
-                Dim sfile As New StreamWriter(filename, False, System.Text.Encoding.Unicode)
-                sfile.WriteLine(RichTextBox1.Text)
-                sfile.Close()
+                ' False overwrites an existing file; Unicode writes UTF-16 with a byte order mark.
+                Using sfile As New StreamWriter(filename, False, System.Text.Encoding.Unicode)
+                    sfile.Write(RichTextBox1.Text)
+                End Using
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -58,14 +57,11 @@ Public Class Form7c
 
         If savefile.FileName <> "" Then
             Try
-                ' OpenMode.Output replaces any existing file content under file number 1.
-                FileOpen(1, savefile.FileName, OpenMode.Output)
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(savefile.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally
-                ' Releases file number 1 even when PrintLine fails, so the next FileOpen(1, ...)
-                ' can reuse it.
                 FileClose(1)
             End Try
         End If

@@ -23,13 +23,13 @@ Public Class Form8b
 
             ' Passing False overwrites an existing file. Encoding.Unicode writes UTF-16 with a
             ' byte order mark, and only the plain Text is saved, not RTF formatting.
-            Dim fs1 As New StreamWriter(FS, False, System.Text.Encoding.Unicode)  'tạo tệp FS để ghi nội dung của RichTextBox1
-            'trong đó: fs1 sử dụng để thao tác đến nội dung trên file FS. Đồng thời cho phép đè file.
-            'mã hóa văn bản là dạng hỗ trợ song ngữ   Encoding.Unicode hoặc Vitens là dạng chỉ hỗ trợ tiếng việt 
+            Using fs1 As New StreamWriter(FS, False, System.Text.Encoding.Unicode)  'tạo tệp FS để ghi nội dung của RichTextBox1
+                'trong đó: fs1 sử dụng để thao tác đến nội dung trên file FS. Đồng thời cho phép đè file.
+                'mã hóa văn bản là dạng hỗ trợ song ngữ   Encoding.Unicode hoặc Vitens là dạng chỉ hỗ trợ tiếng việt 
 
-            fs1.WriteLine(RichTextBox1.Text) 'ghi xuống từng dòng
+                fs1.Write(RichTextBox1.Text) 'ghi xuống từng dòng
 
-            fs1.Close()
+            End Using
 
         Catch ex As Exception
 
@@ -97,12 +97,8 @@ Public Class Form8b
         If fs.FileName = "" Then Exit Sub ' hoàn thành công việc  nếu không có tên tệp 
 
         Try
-            'mở tệp nếu có 
-            FileOpen(1, fs.FileName, OpenMode.Output) ' fs.FileName là đối tượng muốn mở . lệnh openmode.output
-
-            ' PrintLine adds a line break after the text, so each save ends with one extra
-            ' newline.
-            PrintLine(1, RichTextBox1.Text)
+            ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+            System.IO.File.WriteAllText(fs.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
 
         Catch ex As Exception
 

@@ -9,10 +9,10 @@ Public Class Form9b
         If save.FileName <> "" Then
             Try
                 ' False overwrites any existing file, and Encoding.Unicode writes UTF-16 with a
-                ' byte order mark. WriteLine adds a line break after the text.
-                Dim dr As New IO.StreamWriter(save.FileName, False, System.Text.Encoding.Unicode)
-                dr.WriteLine(RichTextBox1.Text)
-                dr.Close()
+                ' byte order mark.
+                Using dr As New IO.StreamWriter(save.FileName, False, System.Text.Encoding.Unicode)
+                    dr.Write(RichTextBox1.Text)
+                End Using
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
             Finally
@@ -52,10 +52,8 @@ Public Class Form9b
         save.ShowDialog()
         If save.FileName <> "" Then
             Try
-                ' Output mode truncates an existing file. The Finally block frees file number 1
-                ' even when writing fails, so the next save can reuse it.
-                FileOpen(1, save.FileName, OpenMode.Output)
-                PrintLine(1, RichTextBox1.Text)
+                ' Writes UTF-16 with a byte order mark, like Lưu, so Mở reads it back unchanged.
+                System.IO.File.WriteAllText(save.FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản mới")
             Finally

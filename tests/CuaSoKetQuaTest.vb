@@ -83,13 +83,16 @@ Public Class CuaSoKetQuaTest
     Public Sub LuuRoiMoDocLaiVanBan(ByVal ten As String)
         Dim f As Form = Mo(ten)
         Dim luu As String = TepMoi(), luuNhu As String = TepMoi()
-        Hop(f).Text = "g = 9.8 ± 0.1 m/s²"
+        Hop(f).Text = "Kết quả: g = 9.8 ± 0.1 m/s²"
         KhiHopThoaiMo(Sub() Bam(f, "LưuToolStripMenuItem"), Sub(h) ChonTep(h, luu))
         KhiHopThoaiMo(Sub() Bam(f, "LưuNhưToolStripMenuItem"), Sub(h) ChonTep(h, luuNhu))
+        ' Mono's file functions write UTF-8 whatever the code page, so the loss of Vietnamese letters
+        ' that an ANSI Lưu như gives on Windows shows here only as a file unlike Lưu's.
+        Assert.Equal(File.ReadAllBytes(luu), File.ReadAllBytes(luuNhu))
         For Each tep As String In {luu, luuNhu}
             Bam(f, "MớiToolStripMenuItem")
             KhiHopThoaiMo(Sub() Bam(f, "MởToolStripMenuItem"), Sub(h) ChonTep(h, tep))
-            Assert.Equal("g = 9.8 ± 0.1 m/s²", Hop(f).Text.TrimEnd())
+            Assert.Equal("Kết quả: g = 9.8 ± 0.1 m/s²", Hop(f).Text.TrimEnd())
         Next
     End Sub
 

@@ -25,13 +25,13 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.CácBàiThựcHànhToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.VậtLí10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.XácĐịnhHệSốMToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.XácĐịnhHệSốMaSátTrượtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.XácĐịnhHệSốCăngBềMặtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.PhươngÁn1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.PhươngÁn2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.XácToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.VậtLí11ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ĐoSuấtĐiệnĐộngVàĐiệnTrởTrongCủaNguồnĐiệnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.XácĐịnhThànhPhầnNằmNgangCủaTừTrườngTráiĐấtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.XácĐịnhChiếtSuấtCủaNướcVàTiêuCựCủaThấuKínhPhânKìToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -39,11 +39,11 @@ Partial Class Form1
         Me.XácĐịnhChuKìDaoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.XácĐịnhTốcĐộTruyềnSóngÂmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.XácĐịnhBướcSóngÁnhSángToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.PhươngÁn1ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.PhươngÁn2ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ThôngSốCốĐịnhToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.QuyƯớcKíHiệuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.QuyƯớcĐơnVịToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ĐạiLượngKhôngĐôToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.QuyƯớcĐơnVịToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ThôngTinTácGiảToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -52,7 +52,7 @@ Partial Class Form1
         '
         Me.MenuStrip1.BackgroundImage = My.Resources.Resources.CHL
         Me.MenuStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Visible
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CácBàiThựcHànhToolStripMenuItem, Me.QuyƯớcĐơnVịToolStripMenuItem, Me.ThôngTinTácGiảToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CácBàiThựcHànhToolStripMenuItem, Me.ThôngSốCốĐịnhToolStripMenuItem, Me.ThôngTinTácGiảToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(731, 24)
@@ -62,57 +62,57 @@ Partial Class Form1
         'CácBàiThựcHànhToolStripMenuItem
         '
         Me.CácBàiThựcHànhToolStripMenuItem.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
-        Me.CácBàiThựcHànhToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem, Me.XácToolStripMenuItem, Me.VậtLí12ToolStripMenuItem})
+        Me.CácBàiThựcHànhToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VậtLí10ToolStripMenuItem, Me.VậtLí11ToolStripMenuItem, Me.VậtLí12ToolStripMenuItem})
         Me.CácBàiThựcHànhToolStripMenuItem.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CácBàiThựcHànhToolStripMenuItem.ForeColor = System.Drawing.SystemColors.Desktop
         Me.CácBàiThựcHànhToolStripMenuItem.Name = "CácBàiThựcHànhToolStripMenuItem"
         Me.CácBàiThựcHànhToolStripMenuItem.Size = New System.Drawing.Size(119, 20)
         Me.CácBàiThựcHànhToolStripMenuItem.Text = "BÀI THỰC HÀNH"
         '
+        'VậtLí10ToolStripMenuItem
+        '
+        Me.VậtLí10ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem, Me.XácĐịnhHệSốMaSátTrượtToolStripMenuItem, Me.XácĐịnhHệSốCăngBềMặtToolStripMenuItem})
+        Me.VậtLí10ToolStripMenuItem.Name = "VậtLí10ToolStripMenuItem"
+        Me.VậtLí10ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.VậtLí10ToolStripMenuItem.Text = "Vật Lí 10"
+        '
         'XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem
         '
-        Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1, Me.XácĐịnhHệSốMToolStripMenuItem, Me.XácĐịnhHệSốCăngBềMặtToolStripMenuItem})
         Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem.Name = "XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem"
-        Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem.Text = "Vật Lí 10"
+        Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem.Size = New System.Drawing.Size(284, 22)
+        Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem.Text = "Xác định gia tốc rơi tự do(Phương án 1)"
         '
-        'XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1
+        'XácĐịnhHệSốMaSátTrượtToolStripMenuItem
         '
-        Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1.Name = "XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1"
-        Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1.Size = New System.Drawing.Size(284, 22)
-        Me.XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1.Text = "Xác định gia tốc rơi tự do(Phương án 1)"
-        '
-        'XácĐịnhHệSốMToolStripMenuItem
-        '
-        Me.XácĐịnhHệSốMToolStripMenuItem.Name = "XácĐịnhHệSốMToolStripMenuItem"
-        Me.XácĐịnhHệSốMToolStripMenuItem.Size = New System.Drawing.Size(284, 22)
-        Me.XácĐịnhHệSốMToolStripMenuItem.Text = "Xác định hệ số ma sát trượt"
+        Me.XácĐịnhHệSốMaSátTrượtToolStripMenuItem.Name = "XácĐịnhHệSốMaSátTrượtToolStripMenuItem"
+        Me.XácĐịnhHệSốMaSátTrượtToolStripMenuItem.Size = New System.Drawing.Size(284, 22)
+        Me.XácĐịnhHệSốMaSátTrượtToolStripMenuItem.Text = "Xác định hệ số ma sát trượt"
         '
         'XácĐịnhHệSốCăngBềMặtToolStripMenuItem
         '
-        Me.XácĐịnhHệSốCăngBềMặtToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PhươngÁn1ToolStripMenuItem, Me.PhươngÁn2ToolStripMenuItem})
+        Me.XácĐịnhHệSốCăngBềMặtToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem, Me.HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem})
         Me.XácĐịnhHệSốCăngBềMặtToolStripMenuItem.Name = "XácĐịnhHệSốCăngBềMặtToolStripMenuItem"
         Me.XácĐịnhHệSốCăngBềMặtToolStripMenuItem.Size = New System.Drawing.Size(284, 22)
         Me.XácĐịnhHệSốCăngBềMặtToolStripMenuItem.Text = "Xác định hệ số căng bề mặt"
         '
-        'PhươngÁn1ToolStripMenuItem
+        'HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem
         '
-        Me.PhươngÁn1ToolStripMenuItem.Name = "PhươngÁn1ToolStripMenuItem"
-        Me.PhươngÁn1ToolStripMenuItem.Size = New System.Drawing.Size(141, 22)
-        Me.PhươngÁn1ToolStripMenuItem.Text = "Phương án 1"
+        Me.HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem.Name = "HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem"
+        Me.HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem.Size = New System.Drawing.Size(141, 22)
+        Me.HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem.Text = "Phương án 1"
         '
-        'PhươngÁn2ToolStripMenuItem
+        'HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem
         '
-        Me.PhươngÁn2ToolStripMenuItem.Name = "PhươngÁn2ToolStripMenuItem"
-        Me.PhươngÁn2ToolStripMenuItem.Size = New System.Drawing.Size(141, 22)
-        Me.PhươngÁn2ToolStripMenuItem.Text = "Phương án 2"
+        Me.HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem.Name = "HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem"
+        Me.HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem.Size = New System.Drawing.Size(141, 22)
+        Me.HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem.Text = "Phương án 2"
         '
-        'XácToolStripMenuItem
+        'VậtLí11ToolStripMenuItem
         '
-        Me.XácToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ĐoSuấtĐiệnĐộngVàĐiệnTrởTrongCủaNguồnĐiệnToolStripMenuItem, Me.XácĐịnhThànhPhầnNằmNgangCủaTừTrườngTráiĐấtToolStripMenuItem, Me.XácĐịnhChiếtSuấtCủaNướcVàTiêuCựCủaThấuKínhPhânKìToolStripMenuItem})
-        Me.XácToolStripMenuItem.Name = "XácToolStripMenuItem"
-        Me.XácToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.XácToolStripMenuItem.Text = "Vật Lí 11"
+        Me.VậtLí11ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ĐoSuấtĐiệnĐộngVàĐiệnTrởTrongCủaNguồnĐiệnToolStripMenuItem, Me.XácĐịnhThànhPhầnNằmNgangCủaTừTrườngTráiĐấtToolStripMenuItem, Me.XácĐịnhChiếtSuấtCủaNướcVàTiêuCựCủaThấuKínhPhânKìToolStripMenuItem})
+        Me.VậtLí11ToolStripMenuItem.Name = "VậtLí11ToolStripMenuItem"
+        Me.VậtLí11ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.VậtLí11ToolStripMenuItem.Text = "Vật Lí 11"
         '
         'ĐoSuấtĐiệnĐộngVàĐiệnTrởTrongCủaNguồnĐiệnToolStripMenuItem
         '
@@ -153,43 +153,43 @@ Partial Class Form1
         '
         'XácĐịnhBướcSóngÁnhSángToolStripMenuItem
         '
-        Me.XácĐịnhBướcSóngÁnhSángToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PhươngÁn1ToolStripMenuItem1, Me.PhươngÁn2ToolStripMenuItem1})
+        Me.XácĐịnhBướcSóngÁnhSángToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem, Me.BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem})
         Me.XácĐịnhBướcSóngÁnhSángToolStripMenuItem.Name = "XácĐịnhBướcSóngÁnhSángToolStripMenuItem"
         Me.XácĐịnhBướcSóngÁnhSángToolStripMenuItem.Size = New System.Drawing.Size(427, 22)
         Me.XácĐịnhBướcSóngÁnhSángToolStripMenuItem.Text = "Xác định bước sóng ánh sáng"
         '
-        'PhươngÁn1ToolStripMenuItem1
+        'BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem
         '
-        Me.PhươngÁn1ToolStripMenuItem1.Name = "PhươngÁn1ToolStripMenuItem1"
-        Me.PhươngÁn1ToolStripMenuItem1.Size = New System.Drawing.Size(144, 22)
-        Me.PhươngÁn1ToolStripMenuItem1.Text = "Phương án 1"
+        Me.BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem.Name = "BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem"
+        Me.BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem.Size = New System.Drawing.Size(144, 22)
+        Me.BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem.Text = "Phương án 1"
         '
-        'PhươngÁn2ToolStripMenuItem1
+        'BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem
         '
-        Me.PhươngÁn2ToolStripMenuItem1.Name = "PhươngÁn2ToolStripMenuItem1"
-        Me.PhươngÁn2ToolStripMenuItem1.Size = New System.Drawing.Size(144, 22)
-        Me.PhươngÁn2ToolStripMenuItem1.Text = "Phương án 2 "
+        Me.BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem.Name = "BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem"
+        Me.BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem.Size = New System.Drawing.Size(144, 22)
+        Me.BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem.Text = "Phương án 2 "
+        '
+        'ThôngSốCốĐịnhToolStripMenuItem
+        '
+        Me.ThôngSốCốĐịnhToolStripMenuItem.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
+        Me.ThôngSốCốĐịnhToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.QuyƯớcKíHiệuToolStripMenuItem, Me.QuyƯớcĐơnVịToolStripMenuItem})
+        Me.ThôngSốCốĐịnhToolStripMenuItem.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ThôngSốCốĐịnhToolStripMenuItem.Name = "ThôngSốCốĐịnhToolStripMenuItem"
+        Me.ThôngSốCốĐịnhToolStripMenuItem.Size = New System.Drawing.Size(135, 20)
+        Me.ThôngSốCốĐịnhToolStripMenuItem.Text = "THÔNG SỐ CỐ ĐỊNH"
+        '
+        'QuyƯớcKíHiệuToolStripMenuItem
+        '
+        Me.QuyƯớcKíHiệuToolStripMenuItem.Name = "QuyƯớcKíHiệuToolStripMenuItem"
+        Me.QuyƯớcKíHiệuToolStripMenuItem.Size = New System.Drawing.Size(158, 22)
+        Me.QuyƯớcKíHiệuToolStripMenuItem.Text = "Quy ước kí hiệu"
         '
         'QuyƯớcĐơnVịToolStripMenuItem
         '
-        Me.QuyƯớcĐơnVịToolStripMenuItem.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
-        Me.QuyƯớcĐơnVịToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ĐạiLượngKhôngĐôToolStripMenuItem, Me.QuyƯớcĐơnVịToolStripMenuItem1})
-        Me.QuyƯớcĐơnVịToolStripMenuItem.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.QuyƯớcĐơnVịToolStripMenuItem.Name = "QuyƯớcĐơnVịToolStripMenuItem"
-        Me.QuyƯớcĐơnVịToolStripMenuItem.Size = New System.Drawing.Size(135, 20)
-        Me.QuyƯớcĐơnVịToolStripMenuItem.Text = "THÔNG SỐ CỐ ĐỊNH"
-        '
-        'ĐạiLượngKhôngĐôToolStripMenuItem
-        '
-        Me.ĐạiLượngKhôngĐôToolStripMenuItem.Name = "ĐạiLượngKhôngĐôToolStripMenuItem"
-        Me.ĐạiLượngKhôngĐôToolStripMenuItem.Size = New System.Drawing.Size(158, 22)
-        Me.ĐạiLượngKhôngĐôToolStripMenuItem.Text = "Quy ước kí hiệu"
-        '
-        'QuyƯớcĐơnVịToolStripMenuItem1
-        '
-        Me.QuyƯớcĐơnVịToolStripMenuItem1.Name = "QuyƯớcĐơnVịToolStripMenuItem1"
-        Me.QuyƯớcĐơnVịToolStripMenuItem1.Size = New System.Drawing.Size(158, 22)
-        Me.QuyƯớcĐơnVịToolStripMenuItem1.Text = "Quy ước đơn vị"
+        Me.QuyƯớcĐơnVịToolStripMenuItem.Size = New System.Drawing.Size(158, 22)
+        Me.QuyƯớcĐơnVịToolStripMenuItem.Text = "Quy ước đơn vị"
         '
         'ThôngTinTácGiảToolStripMenuItem
         '
@@ -220,26 +220,26 @@ Partial Class Form1
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents CácBàiThựcHànhToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VậtLí10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents XácToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VậtLí11ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VậtLí12ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents QuyƯớcĐơnVịToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThôngSốCốĐịnhToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ThôngTinTácGiảToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents XácĐịnhHệSốMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents XácĐịnhHệSốMaSátTrượtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XácĐịnhHệSốCăngBềMặtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ĐoSuấtĐiệnĐộngVàĐiệnTrởTrongCủaNguồnĐiệnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XácĐịnhThànhPhầnNằmNgangCủaTừTrườngTráiĐấtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XácĐịnhChiếtSuấtCủaNướcVàTiêuCựCủaThấuKínhPhânKìToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XácĐịnhChuKìDaoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PhươngÁn1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PhươngÁn2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XácĐịnhTốcĐộTruyềnSóngÂmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XácĐịnhBướcSóngÁnhSángToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ĐạiLượngKhôngĐôToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents QuyƯớcĐơnVịToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PhươngÁn1ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PhươngÁn2ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuyƯớcKíHiệuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuyƯớcĐơnVịToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 
 End Class

@@ -3,22 +3,22 @@
 ''' own.
 ''' </summary>
 Public Class Form1
-    Private Sub XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1.Click
+    Private Sub XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem.Click
         ' Show opens the window without blocking, so several calculation windows and this menu can
         ' be used at the same time.
         Form1a.Show()
 
     End Sub
 
-    Private Sub XácĐịnhHệSốMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XácĐịnhHệSốMToolStripMenuItem.Click
+    Private Sub XácĐịnhHệSốMaSátTrượtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XácĐịnhHệSốMaSátTrượtToolStripMenuItem.Click
         Form2a.Show()
     End Sub
 
-    Private Sub PhươngÁn1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhươngÁn1ToolStripMenuItem.Click
+    Private Sub HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem.Click
         Form3a.Show()
     End Sub
 
-    Private Sub PhươngÁn2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhươngÁn2ToolStripMenuItem.Click
+    Private Sub HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem.Click
         Form4a.Show()
     End Sub
 
@@ -44,23 +44,19 @@ Public Class Form1
         Form8a.Show()
     End Sub
 
-    ''' <summary>
-    ''' These handlers belong to the light-wavelength submenu. The surface-tension items use the
-    ''' same names without the trailing 1.
-    ''' </summary>
-    Private Sub PhươngÁn1ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhươngÁn1ToolStripMenuItem1.Click
+    Private Sub BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem.Click
         Form10a.Show()
     End Sub
 
-    Private Sub PhươngÁn2ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhươngÁn2ToolStripMenuItem1.Click
+    Private Sub BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem.Click
         Form11a.Show()
     End Sub
 
-    Private Sub ĐạiLượngKhôngĐôToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ĐạiLượngKhôngĐôToolStripMenuItem.Click
+    Private Sub QuyƯớcKíHiệuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuyƯớcKíHiệuToolStripMenuItem.Click
         Formquyuoc1.Show()
     End Sub
 
-    Private Sub QuyƯớcĐơnVịToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuyƯớcĐơnVịToolStripMenuItem1.Click
+    Private Sub QuyƯớcĐơnVịToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuyƯớcĐơnVịToolStripMenuItem.Click
         Formquyuoc2.Show()
     End Sub
 

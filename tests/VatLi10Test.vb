@@ -6,7 +6,7 @@ Public Class VatLi10Test
 
     <Fact>
     Public Sub RoiTuDo()
-        MoTuMenu("XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1")
+        MoTuMenu("XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem")
         Dim f = MyProject.Forms.Form1a
         f.TextBox1.Text = "0.9"
         f.DataGridView1.Rows.Add("0.3")
@@ -21,7 +21,7 @@ Public Class VatLi10Test
 
     <Fact>
     Public Sub MaSatTruot()
-        MoTuMenu("XácĐịnhHệSốMToolStripMenuItem")
+        MoTuMenu("XácĐịnhHệSốMaSátTrượtToolStripMenuItem")
         Dim f = MyProject.Forms.Form2a
         f.TextBox1.Text = "60"
         f.TextBox2.Text = "2.45"
@@ -33,7 +33,7 @@ Public Class VatLi10Test
 
     <Fact>
     Public Sub CangBeMatPhuongAn1()
-        MoTuMenu("PhươngÁn1ToolStripMenuItem")
+        MoTuMenu("HệSốCăngBềMặtPhươngÁn1ToolStripMenuItem")
         Dim f = MyProject.Forms.Form3a
         f.TextBox1.Text = "0.05"
         f.TextBox2.Text = "0.03"
@@ -45,7 +45,7 @@ Public Class VatLi10Test
 
     <Fact>
     Public Sub CangBeMatPhuongAn2()
-        MoTuMenu("PhươngÁn2ToolStripMenuItem")
+        MoTuMenu("HệSốCăngBềMặtPhươngÁn2ToolStripMenuItem")
         Dim f = MyProject.Forms.Form4a
         f.TextBox1.Text = "0.002"
         f.DataGridView1.Rows.Add("20", "0.001")
@@ -63,7 +63,7 @@ Public Class VatLi10Test
     <InlineData("0.9", "ba")>
     <InlineData("0.9", Nothing)>
     Public Sub SoLieuThieuChoThongBaoVaKhongBaoCao(ByVal s As String, ByVal t As String)
-        MoTuMenu("XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem1")
+        MoTuMenu("XácĐịnhGiaTốcRơiTựDoPhươngÁn1ToolStripMenuItem")
         Dim f = MyProject.Forms.Form1a
         f.TextBox1.Text = s
         If t IsNot Nothing Then f.DataGridView1.Rows.Add(t)

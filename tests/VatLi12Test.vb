@@ -35,7 +35,7 @@ Public Class VatLi12Test
     <InlineData(1, "0.0013", "0.0012", "λ = 6.25E-07 ± 2.5E-08 m")>
     <InlineData(2, "0.0009", "0.0009", "λ = 4.5E-07 ± 0 m")>
     Public Sub BuocSongHaiKinhLoc(ByVal phan As Integer, ByVal i1 As String, ByVal i2 As String, ByVal ketQua As String)
-        MoTuMenu("PhươngÁn1ToolStripMenuItem1")
+        MoTuMenu("BướcSóngÁnhSángPhươngÁn1ToolStripMenuItem")
         Dim f = MyProject.Forms.Form10a
         f.TextBox1.Text = "0.001"
         f.TextBox2.Text = "2"
@@ -52,7 +52,7 @@ Public Class VatLi12Test
 
     <Fact>
     Public Sub BuocSongLaze()
-        MoTuMenu("PhươngÁn2ToolStripMenuItem1")
+        MoTuMenu("BướcSóngÁnhSángPhươngÁn2ToolStripMenuItem")
         Dim f = MyProject.Forms.Form11a
         f.TextBox1.Text = "0.0005"
         f.DataGridView1.Rows.Add("1", "0.0013")

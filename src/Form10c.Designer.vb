@@ -30,12 +30,12 @@ Partial Class Form10c
         Me.LưuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LưuNhưToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.THoátToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ThoátToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SoạnThảoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HoànTácCtrlZToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LàmLạiCtrlYToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.CắtCtrlCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CắtCtrlXToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaoCtrlCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DánCtrlVToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
@@ -67,7 +67,7 @@ Partial Class Form10c
         '
         'TệpToolStripMenuItem
         '
-        Me.TệpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MớiToolStripMenuItem, Me.MởToolStripMenuItem, Me.LưuToolStripMenuItem, Me.LưuNhưToolStripMenuItem, Me.ToolStripSeparator1, Me.THoátToolStripMenuItem})
+        Me.TệpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MớiToolStripMenuItem, Me.MởToolStripMenuItem, Me.LưuToolStripMenuItem, Me.LưuNhưToolStripMenuItem, Me.ToolStripSeparator1, Me.ThoátToolStripMenuItem})
         Me.TệpToolStripMenuItem.Name = "TệpToolStripMenuItem"
         Me.TệpToolStripMenuItem.Size = New System.Drawing.Size(39, 19)
         Me.TệpToolStripMenuItem.Text = "Tệp"
@@ -101,15 +101,15 @@ Partial Class Form10c
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(115, 6)
         '
-        'THoátToolStripMenuItem
+        'ThoátToolStripMenuItem
         '
-        Me.THoátToolStripMenuItem.Name = "THoátToolStripMenuItem"
-        Me.THoátToolStripMenuItem.Size = New System.Drawing.Size(118, 22)
-        Me.THoátToolStripMenuItem.Text = "Thoát"
+        Me.ThoátToolStripMenuItem.Name = "ThoátToolStripMenuItem"
+        Me.ThoátToolStripMenuItem.Size = New System.Drawing.Size(118, 22)
+        Me.ThoátToolStripMenuItem.Text = "Thoát"
         '
         'SoạnThảoToolStripMenuItem
         '
-        Me.SoạnThảoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HoànTácCtrlZToolStripMenuItem, Me.LàmLạiCtrlYToolStripMenuItem, Me.ToolStripSeparator2, Me.CắtCtrlCToolStripMenuItem, Me.SaoCtrlCToolStripMenuItem, Me.DánCtrlVToolStripMenuItem, Me.ToolStripSeparator3, Me.ChọnHếtToolStripMenuItem})
+        Me.SoạnThảoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HoànTácCtrlZToolStripMenuItem, Me.LàmLạiCtrlYToolStripMenuItem, Me.ToolStripSeparator2, Me.CắtCtrlXToolStripMenuItem, Me.SaoCtrlCToolStripMenuItem, Me.DánCtrlVToolStripMenuItem, Me.ToolStripSeparator3, Me.ChọnHếtToolStripMenuItem})
         Me.SoạnThảoToolStripMenuItem.Name = "SoạnThảoToolStripMenuItem"
         Me.SoạnThảoToolStripMenuItem.Size = New System.Drawing.Size(72, 19)
         Me.SoạnThảoToolStripMenuItem.Text = "Soạn thảo"
@@ -131,11 +131,11 @@ Partial Class Form10c
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(158, 6)
         '
-        'CắtCtrlCToolStripMenuItem
+        'CắtCtrlXToolStripMenuItem
         '
-        Me.CắtCtrlCToolStripMenuItem.Name = "CắtCtrlCToolStripMenuItem"
-        Me.CắtCtrlCToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
-        Me.CắtCtrlCToolStripMenuItem.Text = "Cắt Ctrl+X"
+        Me.CắtCtrlXToolStripMenuItem.Name = "CắtCtrlXToolStripMenuItem"
+        Me.CắtCtrlXToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.CắtCtrlXToolStripMenuItem.Text = "Cắt Ctrl+X"
         '
         'SaoCtrlCToolStripMenuItem
         '
@@ -198,12 +198,12 @@ Partial Class Form10c
     Friend WithEvents LưuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LưuNhưToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents THoátToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThoátToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SoạnThảoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HoànTácCtrlZToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LàmLạiCtrlYToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents CắtCtrlCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CắtCtrlXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaoCtrlCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DánCtrlVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator

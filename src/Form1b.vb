@@ -69,7 +69,7 @@ Public Class Form1b
         End If
     End Sub
 
-    Private Sub ThoátToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles THoátToolStripMenuItem.Click
+    Private Sub ThoátToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThoátToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -99,7 +99,7 @@ Public Class Form1b
         End Try
     End Sub
 
-    Private Sub CắtCtrlCToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CắtCtrlCToolStripMenuItem.Click
+    Private Sub CắtCtrlXToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CắtCtrlXToolStripMenuItem.Click
         RichTextBox1.Cut()
     End Sub
 

@@ -79,7 +79,7 @@ Public Class Form3b
         End If
     End Sub
     '------------- Thoát
-    Private Sub ThoátToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles THoátToolStripMenuItem.Click
+    Private Sub ThoátToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThoátToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -94,7 +94,7 @@ Public Class Form3b
     End Sub
 
     ' Cut
-    Private Sub CắtCtrlCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CắtCtrlCToolStripMenuItem.Click
+    Private Sub CắtCtrlXToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CắtCtrlXToolStripMenuItem.Click
         RichTextBox1.Cut()
     End Sub
     '--------- Copy

@@ -72,7 +72,7 @@ Public Class Form5b
         End If
     End Sub
 
-    Private Sub ThoátToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles THoátToolStripMenuItem.Click
+    Private Sub ThoátToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThoátToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -105,7 +105,7 @@ Public Class Form5b
         End Try
     End Sub
 
-    Private Sub CắtCtrlCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CắtCtrlCToolStripMenuItem.Click
+    Private Sub CắtCtrlXToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CắtCtrlXToolStripMenuItem.Click
         RichTextBox1.Cut()
     End Sub
 

@@ -68,7 +68,7 @@ Public Class Form6b
         End If
     End Sub
 
-    Private Sub ThoátToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles THoátToolStripMenuItem.Click
+    Private Sub ThoátToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThoátToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -101,7 +101,7 @@ Public Class Form6b
     End Sub
 
 
-    Private Sub CắtCtrlCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CắtCtrlCToolStripMenuItem.Click
+    Private Sub CắtCtrlXToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CắtCtrlXToolStripMenuItem.Click
         RichTextBox1.Cut()
     End Sub
 

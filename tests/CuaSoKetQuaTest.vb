@@ -51,7 +51,7 @@ Public Class CuaSoKetQuaTest
     <Theory, MemberData(NameOf(CuaSo))>
     Public Sub ThoatDongCuaSo(ByVal ten As String)
         Dim f As Form = Mo(ten)
-        Bam(f, "THoátToolStripMenuItem")
+        Bam(f, "ThoátToolStripMenuItem")
         Assert.True(f.IsDisposed)
     End Sub
 
@@ -69,7 +69,7 @@ Public Class CuaSoKetQuaTest
         Assert.Equal("abc", hopVanBan.Text.TrimEnd())
         hopVanBan.Text = "xyz"
         Bam(f, "ChọnHếtToolStripMenuItem")
-        Bam(f, "CắtCtrlCToolStripMenuItem")
+        Bam(f, "CắtCtrlXToolStripMenuItem")
         Assert.Equal("", hopVanBan.Text)
         Bam(f, "HoànTácCtrlZToolStripMenuItem")
         Assert.Equal("xyz", hopVanBan.Text)

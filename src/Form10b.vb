@@ -17,10 +17,9 @@ Public Class Form10b
         ' skips the write.
         If Luu.FileName <> "" Then
             Try
-                Dim FileName As String = Luu.FileName
                 ' Writes only the plain Text as UTF-16 with a byte order mark, overwriting any
                 ' existing file; fonts and formatting are not saved.
-                Using objWriter As New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Unicode)
+                Using objWriter As New System.IO.StreamWriter(Luu.FileName, False, System.Text.Encoding.Unicode)
                     objWriter.Write(RichTextBox1.Text)
                 End Using
             Catch ex As Exception

@@ -7,10 +7,9 @@ Public Class Form10c
         ' ShowDialog's result is ignored, so an empty FileName is what marks a cancelled dialog.
         If (save.FileName <> "") Then
             Try
-                Dim strTen1 As String = save.FileName
                 ' False overwrites an existing file; Encoding.Unicode writes UTF-16 with a byte
                 ' order mark, which the reader in Mở detects.
-                Using sw As New System.IO.StreamWriter(strTen1, False, System.Text.Encoding.Unicode)
+                Using sw As New System.IO.StreamWriter(save.FileName, False, System.Text.Encoding.Unicode)
                     ' Only the plain Text is written, so fonts and formatting are not kept.
                     sw.Write(RichTextBox1.Text)
                 End Using

@@ -7,12 +7,9 @@ Public Class Form11b
         ' A cancelled dialog leaves FileName empty, so this check is what skips writing.
         If sfd.FileName <> "" Then
             Try
-                Dim file As String = sfd.FileName
-                Dim tw As System.IO.StreamWriter
                 ' False overwrites any existing file, and Unicode writes UTF-16 with a byte order
                 ' mark.
-                tw = New System.IO.StreamWriter(file, False, System.Text.Encoding.Unicode)
-                Using tw
+                Using tw As New System.IO.StreamWriter(sfd.FileName, False, System.Text.Encoding.Unicode)
                     ' Text holds only the characters, so fonts and formatting are not saved.
                     tw.Write(RichTextBox1.Text)
                 End Using

@@ -9,12 +9,10 @@ Public Class Form1b
         ' was chosen.
         If SaveFileDiaLog.FileName <> "" Then
             Try
-                Dim name As String
-                name = SaveFileDiaLog.FileName
                 ' False overwrites any existing file. The Unicode encoding writes UTF-16 with a
                 ' byte order mark. Only the plain Text is saved, so formatting and font are not
                 ' kept.
-                Using FileWriter As New System.IO.StreamWriter(name, False, System.Text.Encoding.Unicode)
+                Using FileWriter As New System.IO.StreamWriter(SaveFileDiaLog.FileName, False, System.Text.Encoding.Unicode)
                     FileWriter.Write(RichTextBox1.Text)
                 End Using
             Catch ex As Exception

@@ -12,10 +12,9 @@ Public Class Form2b
         ' what skips the write on cancel.
         If (dlg.FileName <> "") Then
             Try
-                Dim a = dlg.FileName
                 ' Writes the plain Text as UTF-16 with a byte order mark, overwriting any existing
                 ' file; no RTF markup is saved despite the extension.
-                Using sw As New StreamWriter(a, False, Encoding.Unicode)
+                Using sw As New StreamWriter(dlg.FileName, False, Encoding.Unicode)
                     sw.Write(RichTextBox1.Text)
                 End Using
             Catch ex As Exception

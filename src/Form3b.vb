@@ -15,13 +15,9 @@ Public Class Form3b
         ' FileName stays empty when the dialog is cancelled, so nothing is written then.
         If sfilena.FileName <> "" Then
             Try
-                Dim fil As String = sfilena.FileName
-                Dim txtline As StreamWriter
-
                 ' False overwrites any existing file, and Unicode writes UTF-16 with a byte order
                 ' mark.
-                txtline = New StreamWriter(fil, False, System.Text.Encoding.Unicode)
-                Using txtline
+                Using txtline As New StreamWriter(sfilena.FileName, False, System.Text.Encoding.Unicode)
                     ' Text holds only the characters, so fonts and formatting are not written.
                     txtline.Write(RichTextBox1.Text)
                 End Using

@@ -5,17 +5,15 @@ Imports System.IO
 ''' </summary>
 Public Class Form5b
     Private Sub LưuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LưuToolStripMenuItem.Click
-        Dim n As String
         Dim SaveFileDialog1 As New SaveFileDialog
         SaveFileDialog1.Filter = "Tệp văn bản (*.rtf) | *.rtf"
         SaveFileDialog1.ShowDialog()
         ' Cancelling the dialog leaves FileName empty, so nothing is written.
         If SaveFileDialog1.FileName <> "" Then
             Try
-                n = SaveFileDialog1.FileName
                 ' False overwrites any existing file rather than appending; Unicode writes UTF-16
                 ' with a byte order mark.
-                Using outf As New StreamWriter(n, False, System.Text.Encoding.Unicode)
+                Using outf As New StreamWriter(SaveFileDialog1.FileName, False, System.Text.Encoding.Unicode)
                     ' Text holds characters only, so fonts are not saved.
                     outf.Write(RichTextBox1.Text)
                 End Using

@@ -13,10 +13,9 @@ Public Class Form7b
         ' Cancelling the dialog leaves FileName empty, so nothing is written.
         If Save.FileName <> "" Then
             Try
-                Dim FileName As String = Save.FileName
                 ' False overwrites an existing file, and Unicode writes UTF-16 with a byte-order
                 ' mark.
-                Using SW As New StreamWriter(FileName, False, System.Text.Encoding.Unicode)
+                Using SW As New StreamWriter(Save.FileName, False, System.Text.Encoding.Unicode)
                     SW.Write(RichTextBox1.Text)
                 End Using
             Catch Ex As Exception

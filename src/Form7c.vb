@@ -12,9 +12,8 @@ Public Class Form7c
         ' A cancelled dialog leaves FileName empty, so nothing is written.
         If savefile.FileName <> "" Then
             Try
-                Dim filename As String = savefile.FileName
                 ' False overwrites an existing file; Unicode writes UTF-16 with a byte order mark.
-                Using sfile As New StreamWriter(filename, False, System.Text.Encoding.Unicode)
+                Using sfile As New StreamWriter(savefile.FileName, False, System.Text.Encoding.Unicode)
                     sfile.Write(RichTextBox1.Text)
                 End Using
             Catch ex As Exception

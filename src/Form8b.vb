@@ -19,12 +19,10 @@ Public Class Form8b
 
         Try ' xử lý lỗi khi ghi file
 
-            Dim FS As String = frsave.FileName  'tên của đối tượng tệp muốn lưu
-
             ' Passing False overwrites an existing file. Encoding.Unicode writes UTF-16 with a
             ' byte order mark, and only the plain Text is saved, not RTF formatting.
-            Using fs1 As New StreamWriter(FS, False, System.Text.Encoding.Unicode)  'tạo tệp FS để ghi nội dung của RichTextBox1
-                'trong đó: fs1 sử dụng để thao tác đến nội dung trên file FS. Đồng thời cho phép đè file.
+            Using fs1 As New StreamWriter(frsave.FileName, False, System.Text.Encoding.Unicode)  'tạo tệp frsave.FileName để ghi nội dung của RichTextBox1
+                'trong đó: fs1 sử dụng để thao tác đến nội dung trên file frsave.FileName. Đồng thời cho phép đè file.
                 'mã hóa văn bản là dạng hỗ trợ song ngữ   Encoding.Unicode hoặc Vitens là dạng chỉ hỗ trợ tiếng việt 
 
                 fs1.Write(RichTextBox1.Text) 'ghi xuống từng dòng

@@ -31,21 +31,21 @@ Public Class Form11b
         ofd.Filter = "Tệp văn bản (*rtf) | *.rtf"
         ofd.ShowDialog()
         If ofd.FileName <> "" Then
-            Dim RTF As System.IO.StreamReader
+            Dim sr As System.IO.StreamReader
             Try
 
                 ' The reader detects the byte order mark, so files written by Lưu come back as
                 ' UTF-16.
-                RTF = New System.IO.StreamReader(ofd.FileName)
+                sr = New System.IO.StreamReader(ofd.FileName)
 
-                RichTextBox1.Text = RTF.ReadToEnd
+                RichTextBox1.Text = sr.ReadToEnd
             Catch ex As Exception
                 MsgBox("Lỗi mở file")
             Finally
-                ' RTF stays Nothing when the constructor throws, for example on a missing file, so
+                ' sr stays Nothing when the constructor throws, for example on a missing file, so
                 ' only an opened reader is closed.
-                If RTF IsNot Nothing Then
-                    RTF.Close()
+                If sr IsNot Nothing Then
+                    sr.Close()
                 End If
             End Try
         End If

@@ -32,20 +32,20 @@ Public Class Form2b
 
     Private Sub MởToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MởToolStripMenuItem.Click
         Dim dlg As New OpenFileDialog
-        Dim sw As StreamReader = Nothing
+        Dim sr As StreamReader = Nothing
         dlg.Filter = "Tệp văn bản (*rtf) | *.rtf"
         dlg.ShowDialog()
         If (dlg.FileName <> "") Then
             Try
                 ' StreamReader detects the byte order mark, so files written by Save as UTF-16
                 ' read back correctly.
-                sw = New StreamReader(dlg.FileName)
-                RichTextBox1.Text = sw.ReadToEnd()
+                sr = New StreamReader(dlg.FileName)
+                RichTextBox1.Text = sr.ReadToEnd()
             Catch ex As Exception
                 MsgBox("Lỗi mở file")
             Finally
-                If sw IsNot Nothing Then
-                    sw.Close()
+                If sr IsNot Nothing Then
+                    sr.Close()
                 End If
             End Try
         End If

@@ -10,8 +10,8 @@ Public Class Form9b
             Try
                 ' False overwrites any existing file, and Encoding.Unicode writes UTF-16 with a
                 ' byte order mark.
-                Using dr As New IO.StreamWriter(save.FileName, False, System.Text.Encoding.Unicode)
-                    dr.Write(RichTextBox1.Text)
+                Using sw As New IO.StreamWriter(save.FileName, False, System.Text.Encoding.Unicode)
+                    sw.Write(RichTextBox1.Text)
                 End Using
             Catch ex As Exception
                 MsgBox("Hãy nhập tên văn bản ")
@@ -32,16 +32,16 @@ Public Class Form9b
         If open.FileName <> "" Then
             ' Declared before the Try so the Finally block closes the reader only when the
             ' constructor succeeded.
-            Dim dr As IO.StreamReader = Nothing
+            Dim sr As IO.StreamReader = Nothing
             Try
                 ' The reader detects the encoding from the byte order mark, so files saved by Lưu
                 ' load back correctly. The content goes into Text, so it is shown as plain text.
-                dr = New IO.StreamReader(open.FileName)
-                RichTextBox1.Text = dr.ReadToEnd()
+                sr = New IO.StreamReader(open.FileName)
+                RichTextBox1.Text = sr.ReadToEnd()
             Catch ex As Exception
                 MsgBox("Lỗi mở file")
             Finally
-                If dr IsNot Nothing Then dr.Close()
+                If sr IsNot Nothing Then sr.Close()
             End Try
         End If
     End Sub
@@ -84,10 +84,10 @@ Public Class Form9b
 
     Private Sub PhôngToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhôngToolStripMenuItem.Click
         Try
-            Dim open As New FontDialog
+            Dim fd As New FontDialog
             ' Only OK applies the font, and it applies to the whole box rather than the selection.
-            If open.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                RichTextBox1.Font = open.Font
+            If fd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                RichTextBox1.Font = fd.Font
             End If
         Catch ex As Exception
         End Try
